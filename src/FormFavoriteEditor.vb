@@ -1,0 +1,19 @@
+Public Class FormFavoriteEditor
+
+    Private Sub FormFavoriteEditor_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.FavoriteTableAdapter.Fill(Me.WelriDexFavoriteDataSet.Favorite)
+        Me.CenterToParent()
+    End Sub
+
+    Private Sub SaveToolStripButton_Click(sender As Object, e As EventArgs) Handles SaveToolStripButton.Click
+        On Error Resume Next
+        ' Validate and EndEdit must run before Update, or the row still being edited is not saved.
+        Me.Validate()
+        Me.FavoriteBindingSource.EndEdit()
+        Me.FavoriteTableAdapter.Update(Me.WelriDexFavoriteDataSet.Favorite)
+    End Sub
+
+    Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles PictureBox4.Click
+        Me.Close()
+    End Sub
+End Class
