@@ -1,0 +1,5 @@
+CREATE TABLE StartPage (ID INTEGER PRIMARY KEY AUTOINCREMENT, StartPage TEXT, Url TEXT);
+CREATE TABLE Favorite (ID INTEGER PRIMARY KEY AUTOINCREMENT, Title TEXT, Url TEXT);
+CREATE TABLE HomePage (ID INTEGER PRIMARY KEY AUTOINCREMENT, HomePage TEXT, Url TEXT);
+INSERT INTO StartPage (StartPage, Url) VALUES ('Start page', 'about:blank');
+INSERT INTO HomePage (HomePage, Url) VALUES ('Home page', 'about:blank');
