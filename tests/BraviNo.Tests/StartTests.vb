@@ -1,0 +1,25 @@
+Public Class StartTests
+    Implements IDisposable
+
+    Private ReadOnly Database As String = NewDatabase()
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub Start_FillsTablesLaysOutAndOpensSavedStartPage()
+        Dim start As String = Page("/start", "Start here")
+        Query(Database, "UPDATE StartPage SET Url = @0", start)
+        Query(Database, "INSERT INTO Favorite (Title, Url) VALUES ('A', @0)", start)
+
+        Dim form As FormBraviNo = StartMainWindow()
+
+        Assert.Equal({1, 1, 1}, {form.WelriDexFavoriteDataSet.StartPage.Rows.Count, form.WelriDexFavoriteDataSet.Favorite.Rows.Count, form.WelriDexFavoriteDataSet.HomePage.Rows.Count})
+        Assert.Equal(Screen.PrimaryScreen.Bounds.Width - 168, form.PanelBrowser.Width)
+        Assert.Equal("WebBrowser1", form.TextBoxWebBrowser.Text)
+        Assert.Equal(0, form.PanelBrowser.Controls.GetChildIndex(form.WebBrowser1))
+        Assert.Equal(start, form.WebBrowser1.Url.ToString())
+        Assert.Equal("Start here", form.WebBrowser1.DocumentTitle)
+    End Sub
+End Class
