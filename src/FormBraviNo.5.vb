@@ -283,7 +283,7 @@ Partial Public Class FormBraviNo
         ButtonHomepageEdit.BackColor = Color.LightGreen
     End Sub
 
-    Private Sub ButtonPasteUrl_KeyUp(sender As Object, e As KeyEventArgs) Handles ButtonPasteUrl.KeyUp
+    Private Sub ButtonPasteUrl_MouseDown(sender As Object, e As MouseEventArgs) Handles ButtonPasteUrl.MouseDown
         ButtonPasteUrl.BackColor = Color.Red
     End Sub
 
