@@ -73,19 +73,21 @@ namespace Mono.WebKit
         }
 
         public void Reload() { Reload(ReloadOption.None); }
-        public void Reload(ReloadOption option) { if (index >= 0) Show(history[index]); }
+        // As in the engine the program was written for, a reload raises no navigation events: Mono
+        // calls Refresh, and so Reload, on every slot whenever the window is disabled for a dialog.
+        public void Reload(ReloadOption option) { if (index >= 0) Show(history[index], false); }
         // Pages load at once inside Go, so there is never a load in progress to stop.
         public void Stop() { }
         public bool CanGoBack { get { return index > 0; } }
         public bool CanGoForward { get { return index < history.Count - 1; } }
         public int HistoryCount { get { return history.Count; } }
 
-        void Show(Uri uri)
+        void Show(Uri uri, bool navigation = true)
         {
             string address = uri.AbsoluteUri;
-            if (LoadStarted != null) LoadStarted(this, new LoadStartedEventArgs(address, ""));
+            if (navigation && LoadStarted != null) LoadStarted(this, new LoadStartedEventArgs(address, ""));
             document = new Document(this, address, Fetch(uri));
-            if (LoadCommited != null) LoadCommited(this, new LoadCommitedEventArgs(address));
+            if (navigation && LoadCommited != null) LoadCommited(this, new LoadCommitedEventArgs(address));
             if (LoadFinished != null) LoadFinished(this, new LoadFinishedEventArgs(address));
             // Mono fills the control's DocumentTitle only once its Document has been read.
             var control = System.Windows.Forms.Control.FromHandle(handle) as System.Windows.Forms.WebBrowser;
