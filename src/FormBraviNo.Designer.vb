@@ -403,7 +403,8 @@ Partial Class FormBraviNo
         '
         'TextBoxHomepage
         '
-        Me.TextBoxHomepage.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.HomePageBindingSource, "Url", True))
+        ' Mono's Validate and EndEdit do not pull the text into the row, so the edit goes in as it is typed.
+        Me.TextBoxHomepage.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.HomePageBindingSource, "Url", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBoxHomepage.Font = New System.Drawing.Font("SimSun", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         Me.TextBoxHomepage.Location = New System.Drawing.Point(13, 96)
         Me.TextBoxHomepage.Name = "TextBoxHomepage"
@@ -419,6 +420,8 @@ Partial Class FormBraviNo
         '
         'DataGridView1
         '
+        ' Mono's grid adds its new-row placeholder to the bound list at once, which would make an empty record current.
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDDataGridViewTextBoxColumn, Me.HomePageDataGridViewTextBoxColumn, Me.UrlDataGridViewTextBoxColumn})

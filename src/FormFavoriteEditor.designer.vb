@@ -68,6 +68,8 @@ Partial Class FormFavoriteEditor
         '
         'DataGridView1
         '
+        ' Mono's grid adds its new-row placeholder to the bound list at once, which would make an empty record current.
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.DataGridView1.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
@@ -235,7 +237,8 @@ Partial Class FormFavoriteEditor
         '
         'TextBoxTitle
         '
-        Me.TextBoxTitle.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FavoriteBindingSource, "Title", True))
+        ' Mono's Validate and EndEdit do not pull the text into the row, so the edit goes in as it is typed.
+        Me.TextBoxTitle.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FavoriteBindingSource, "Title", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBoxTitle.Location = New System.Drawing.Point(108, 12)
         Me.TextBoxTitle.Name = "TextBoxTitle"
         Me.TextBoxTitle.Size = New System.Drawing.Size(307, 25)
@@ -243,7 +246,7 @@ Partial Class FormFavoriteEditor
         '
         'TextBoxUrl
         '
-        Me.TextBoxUrl.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FavoriteBindingSource, "Url", True))
+        Me.TextBoxUrl.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FavoriteBindingSource, "Url", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBoxUrl.Location = New System.Drawing.Point(108, 51)
         Me.TextBoxUrl.Name = "TextBoxUrl"
         Me.TextBoxUrl.Size = New System.Drawing.Size(307, 25)

@@ -57,6 +57,8 @@ Partial Class FormStartPage
         '
         'DataGridViewStartPage
         '
+        ' Mono's grid adds its new-row placeholder to the bound list at once, which would make an empty record current.
+        Me.DataGridViewStartPage.AllowUserToAddRows = False
         Me.DataGridViewStartPage.AutoGenerateColumns = False
         Me.DataGridViewStartPage.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridViewStartPage.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDDataGridViewTextBoxColumn, Me.StartPageDataGridViewTextBoxColumn, Me.UrlDataGridViewTextBoxColumn})
@@ -92,7 +94,8 @@ Partial Class FormStartPage
         '
         'TextBoxStartUrl
         '
-        Me.TextBoxStartUrl.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StartPageBindingSource, "Url", True))
+        ' Mono's Validate and EndEdit do not pull the text into the row, so the edit goes in as it is typed.
+        Me.TextBoxStartUrl.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StartPageBindingSource, "Url", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBoxStartUrl.Location = New System.Drawing.Point(69, 56)
         Me.TextBoxStartUrl.Name = "TextBoxStartUrl"
         Me.TextBoxStartUrl.Size = New System.Drawing.Size(336, 21)
