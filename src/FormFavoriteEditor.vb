@@ -16,4 +16,12 @@ Public Class FormFavoriteEditor
     Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles PictureBox4.Click
         Me.Close()
     End Sub
+
+    Private Sub FavoriteBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles FavoriteBindingSource.ListChanged
+        ' A record made by AddNew becomes the current one, so the text boxes fill it; Mono's
+        ' BindingSource.AddNew leaves the current record where it was.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(FavoriteBindingSource(e.NewIndex), DataRowView).IsNew Then
+            FavoriteBindingSource.Position = e.NewIndex
+        End If
+    End Sub
 End Class
