@@ -65,13 +65,19 @@ Namespace WelriDexFavoriteDataSetTableAdapters
 
         ''' <summary>
         ''' Writes the added, changed and deleted rows and returns how many were written. An added
-        ''' row is read back, so it takes the ID the database gave it.
+        ''' row takes the ID the database gave it.
         ''' </summary>
         Public Function Update(dataTable As DataTable) As Integer
             Using connection As SqliteConnection = OpenConnection(), adapter As New SqliteDataAdapter()
-                adapter.InsertCommand = NewCommand(connection, "INSERT INTO " & TableName & " (" & TextColumn & ", Url) VALUES (@Text, @Url); " & SelectText & " WHERE ID = last_insert_rowid()")
+                adapter.InsertCommand = NewCommand(connection, "INSERT INTO " & TableName & " (" & TextColumn & ", Url) VALUES (@Text, @Url)")
                 adapter.UpdateCommand = NewCommand(connection, "UPDATE " & TableName & " SET " & TextColumn & " = @Text, Url = @Url WHERE ID = @ID")
                 adapter.DeleteCommand = NewCommand(connection, "DELETE FROM " & TableName & " WHERE ID = @ID")
+                AddHandler adapter.RowUpdated,
+                    Sub(sender As Object, e As Common.RowUpdatedEventArgs)
+                        If e.StatementType = StatementType.Insert AndAlso e.RecordsAffected = 1 Then
+                            e.Row("ID") = CInt(New SqliteCommand("SELECT last_insert_rowid()", connection).ExecuteScalar())
+                        End If
+                    End Sub
                 Return adapter.Update(dataTable)
             End Using
         End Function
