@@ -22,4 +22,30 @@ Public Class StartTests
         Assert.Equal(start, form.WebBrowser1.Url.ToString())
         Assert.Equal("Start here", form.WebBrowser1.DocumentTitle)
     End Sub
+
+    <Fact>
+    Public Sub Help_OpensTheHelpWindowOnTheHelpPage()
+        Dim form As FormBraviNo = StartMainWindow()
+
+        Click(form.LabelHelp)
+
+        Dim help As FormHelp = BraviNo.My.MyProject.Forms.FormHelp
+        Assert.True(help.Visible)
+        Assert.Equal("WelriDex Browser Help", help.WebBrowser1.DocumentTitle)
+        Assert.Contains("Back and Forward", help.WebBrowser1.Document.Body.InnerText)
+    End Sub
+
+    <Fact>
+    Public Sub About_ShowsTheNameAndVersionAndOKCloses()
+        Dim form As FormBraviNo = StartMainWindow()
+
+        Click(form.LabelAbout)
+
+        Dim about As AboutBox1 = BraviNo.My.MyProject.Forms.AboutBox1
+        Assert.True(about.Visible)
+        Assert.Equal("WelriDex Browser", about.LabelProductName.Text)
+        Assert.Equal("Version 1.0.0.0", about.LabelVersion.Text)
+        about.OKButton.PerformClick()
+        Assert.False(about.Visible)
+    End Sub
 End Class
