@@ -223,4 +223,34 @@ Public Class BrowsingTests
             Assert.Equal(Color.LightGreen, button.BackColor)
         Next
     End Sub
+
+    <Fact>
+    Public Sub GoToAddress_WithoutSchemeGetsHttpAnInvalidOneLeavesTheSlotAndAFailedOneSaysWhy()
+        Dim plain As String = Page("/plain", "Plain")
+        Form.TextBoxUrl.Text = plain.Substring("http://".Length)
+        Form.ButtonGo.PerformClick()
+        Assert.Equal(plain, Form.WebBrowser1.Url.ToString())
+
+        Form.TextBoxUrl.Text = "http://[bad"
+        Form.ButtonGo.PerformClick()
+        Assert.Equal(plain, Form.WebBrowser1.Url.ToString())
+
+        Form.TextBoxUrl.Text = Site & "missing"
+        Form.ButtonGo.PerformClick()
+        Assert.Equal(Site & "missing", Form.WebBrowser1.Url.ToString())
+        Assert.Contains("404", Form.WebBrowser1.Document.Body.InnerText)
+    End Sub
+
+    <Fact>
+    Public Sub LinkClick_FollowsALinkInTheSameSlotAndShowsItInTheStatusText()
+        Dim target As String = Page("/followed", "Followed")
+        Form.WebBrowser2.Navigate(Page("/links", "Links", "<p>text</p><a id=""link"" href=""followed"">go</a>"))
+
+        Form.WebBrowser2.Document.GetElementById("link").RaiseEvent("onclick")
+
+        Assert.Equal(target, Form.WebBrowser2.Url.ToString())
+        Assert.Equal(target, Form.WebBrowser2.StatusText)
+        Assert.Equal("Followed", Form.WebBrowser2.DocumentTitle)
+        Assert.Equal("about:blank", Form.WebBrowser3.Url.ToString())
+    End Sub
 End Class
