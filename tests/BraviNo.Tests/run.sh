@@ -4,7 +4,8 @@
 set -u
 cd "$(dirname "$0")"
 dotnet build -nologo -v q BraviNo.Tests.vbproj || exit 1
-runner=$(ls "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
+packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
+runner="$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 out=$(mktemp)
 MONO_BROWSER_ENGINE=webkit WEBKIT_DRIVE_ROOT="$PWD/bin/Debug/net48" mono "$runner" bin/Debug/net48/BraviNo.Tests.dll -noshadow -parallel none "$@" 2>&1 | tee "$out"
 summary=$(grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*' "$out" | tail -1)
