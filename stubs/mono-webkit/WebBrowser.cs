@@ -24,6 +24,7 @@ namespace Mono.WebKit
     {
         IntPtr handle;
         Document document;
+        System.Windows.Forms.TextBox text;
         readonly List<Uri> history = new List<Uri>();
         int index = -1;
 
@@ -91,7 +92,15 @@ namespace Mono.WebKit
             if (LoadFinished != null) LoadFinished(this, new LoadFinishedEventArgs(address));
             // Mono fills the control's DocumentTitle only once its Document has been read.
             var control = System.Windows.Forms.Control.FromHandle(handle) as System.Windows.Forms.WebBrowser;
-            if (control != null) control.Document.ToString();
+            if (control == null) return;
+            control.Document.ToString();
+            // The only drawing the stand-in does: the page's plain text.
+            if (text == null)
+            {
+                text = new System.Windows.Forms.TextBox { Multiline = true, ReadOnly = true, Dock = System.Windows.Forms.DockStyle.Fill, ScrollBars = System.Windows.Forms.ScrollBars.Vertical };
+                control.Controls.Add(text);
+            }
+            text.Text = document.PlainText();
         }
 
         static string Fetch(Uri uri)
@@ -252,6 +261,16 @@ namespace Mono.WebKit
                     open.Push(element);
             }
             while (open.Count > 0) open.Pop().End(Source.Length, Source.Length);
+        }
+
+        // The body's text with a line for each block, as it would read on screen.
+        internal string PlainText()
+        {
+            var body = (Element)(Body ?? DocumentElement);
+            string text = Regex.Replace(body.InnerHTML, @"<(script|style)\b.*?</\1\s*>|<!--.*?-->", "", RegexOptions.Singleline | RegexOptions.IgnoreCase);
+            text = Regex.Replace(text, @"<(br|/?p|/?div|/?h\d|/?li|/?ul|/?tr)\b[^>]*>", "\n", RegexOptions.IgnoreCase);
+            text = WebUtility.HtmlDecode(Regex.Replace(text, "<[^>]*>", ""));
+            return string.Join("\r\n", text.Split('\n').Select(line => Regex.Replace(line, @"\s+", " ").Trim()).Where(line => line != ""));
         }
 
         internal WebBrowser Engine { get { return engine; } }
