@@ -4,8 +4,9 @@
 // file: and http: addresses for real, keeps a history for Back and Forward, parses each page into
 // its elements (tag name, attributes, text), tracks the active element and the status text, and
 // turns a click on a link into a navigation or, for target="_blank", a new-window request. It runs
-// no script, applies no style and draws nothing. A drive-letter address (C:\...) is read under the
-// folder that the environment variable WEBKIT_DRIVE_ROOT names. Members that nothing calls throw.
+// no script, applies no style and shows only the page's plain text. A drive-letter address
+// (C:\...) is read under the folder that the environment variable WEBKIT_DRIVE_ROOT names.
+// Members that nothing calls throw.
 using System;
 using System.Collections;
 using System.Collections.Generic;
@@ -35,7 +36,8 @@ namespace Mono.WebKit
         public IDocument Document { get { return document; } }
         public INavigation Navigation { get { return this; } }
 
-        // Nothing is drawn, so the control's focus, visibility and size changes need no work here.
+        // The plain text box docks itself, so the control's focus, visibility and size changes need
+        // no work here.
         public void Shutdown() { }
         public void FocusIn(FocusOption focus) { }
         public void FocusOut() { }
@@ -215,6 +217,8 @@ namespace Mono.WebKit
     {
         static readonly Regex Tag = new Regex(@"<!--.*?-->|<(/?)([A-Za-z][A-Za-z0-9]*)((?:[^>""']|""[^""]*""|'[^']*')*)>", RegexOptions.Singleline);
         static readonly Regex Attribute = new Regex(@"([^\s=/]+)(?:\s*=\s*(?:""([^""]*)""|'([^']*)'|([^\s>]+)))?");
+        // What is not shown as text: scripts, style sheets and comments.
+        internal static readonly Regex Hidden = new Regex(@"<(script|style)\b.*?</\1\s*>|<!--.*?-->", RegexOptions.Singleline | RegexOptions.IgnoreCase);
         static readonly string[] Empty = { "AREA", "BASE", "BR", "COL", "EMBED", "HR", "IMG", "INPUT", "LINK", "META", "PARAM", "SOURCE", "TRACK", "WBR" };
 
         readonly WebBrowser engine;
@@ -267,14 +271,13 @@ namespace Mono.WebKit
         internal string PlainText()
         {
             var body = (Element)(Body ?? DocumentElement);
-            string text = Regex.Replace(body.InnerHTML, @"<(script|style)\b.*?</\1\s*>|<!--.*?-->", "", RegexOptions.Singleline | RegexOptions.IgnoreCase);
+            string text = Hidden.Replace(body.InnerHTML, "");
             text = Regex.Replace(text, @"<(br|/?p|/?div|/?h\d|/?li|/?ul|/?tr)\b[^>]*>", "\n", RegexOptions.IgnoreCase);
             text = WebUtility.HtmlDecode(Regex.Replace(text, "<[^>]*>", ""));
             return string.Join("\r\n", text.Split('\n').Select(line => Regex.Replace(line, @"\s+", " ").Trim()).Where(line => line != ""));
         }
 
         internal WebBrowser Engine { get { return engine; } }
-        internal IEnumerable<Element> Elements { get { return elements; } }
         public string Url { get { return url; } }
         public IElement DocumentElement { get { return elements.FirstOrDefault(e => e.TagName == "HTML") ?? elements.FirstOrDefault(); } }
         public IElement Body { get { return elements.FirstOrDefault(e => e.TagName == "BODY"); } }
@@ -343,7 +346,7 @@ namespace Mono.WebKit
         {
             get
             {
-                string text = Regex.Replace(InnerHTML, @"<(script|style)\b.*?</\1\s*>|<!--.*?-->", "", RegexOptions.Singleline | RegexOptions.IgnoreCase);
+                string text = Document.Hidden.Replace(InnerHTML, "");
                 text = TagName == "SCRIPT" || TagName == "STYLE" ? text : Regex.Replace(text, "<[^>]*>", " ");
                 return Regex.Replace(WebUtility.HtmlDecode(text), @"\s+", " ").Trim();
             }
