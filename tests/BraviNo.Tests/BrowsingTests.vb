@@ -3,14 +3,9 @@
 ''' loading pages from 127.0.0.1.
 ''' </summary>
 Public Class BrowsingTests
-    Implements IDisposable
+    Inherits ProgramTest
 
-    Private ReadOnly Database As String = NewDatabase()
     Private ReadOnly Form As FormBraviNo = StartMainWindow()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        CloseAll()
-    End Sub
 
     Private Function Buttons() As Button()
         Return {Form.ButtonWebBrowser1, Form.ButtonWebBrowser2, Form.ButtonWebBrowser3, Form.ButtonWebBrowser4, Form.ButtonWebBrowser5,

@@ -3,13 +3,7 @@
 ''' each test reads its own database file back.
 ''' </summary>
 Public Class DataTests
-    Implements IDisposable
-
-    Private ReadOnly Database As String = NewDatabase()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        CloseAll()
-    End Sub
+    Inherits ProgramTest
 
     <Fact>
     Public Sub Home_LoadsTheSavedHomePageInTheSelectedSlot()

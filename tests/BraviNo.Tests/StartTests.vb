@@ -1,11 +1,5 @@
 Public Class StartTests
-    Implements IDisposable
-
-    Private ReadOnly Database As String = NewDatabase()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        CloseAll()
-    End Sub
+    Inherits ProgramTest
 
     <Fact>
     Public Sub Start_FillsTablesLaysOutAndOpensSavedStartPage()

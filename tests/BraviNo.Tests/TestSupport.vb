@@ -141,3 +141,14 @@ Public Module TestSupport
     End Function
 
 End Module
+
+''' <summary>A test of the program: a database of its own, and every window closed after it.</summary>
+Public MustInherit Class ProgramTest
+    Implements IDisposable
+
+    Protected ReadOnly Database As String = NewDatabase()
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAll()
+    End Sub
+End Class
