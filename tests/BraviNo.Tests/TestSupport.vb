@@ -150,5 +150,6 @@ Public MustInherit Class ProgramTest
 
     Public Sub Dispose() Implements IDisposable.Dispose
         CloseAll()
+        IO.File.Delete(Database)
     End Sub
 End Class
