@@ -67,7 +67,7 @@ Partial Public Class FormBraviNo
         ' unchanged and shows a message instead.
         Dim iData As IDataObject = Clipboard.GetDataObject()
 
-        If iData.GetDataPresent(DataFormats.Text) Then
+        If iData IsNot Nothing AndAlso iData.GetDataPresent(DataFormats.Text) Then
 
             TextBoxHomepage.Text = CType(iData.GetData(DataFormats.Text), String)
 
@@ -384,7 +384,7 @@ Partial Public Class FormBraviNo
 
         Dim iData As IDataObject = Clipboard.GetDataObject()
 
-        If iData.GetDataPresent(DataFormats.Text) Then
+        If iData IsNot Nothing AndAlso iData.GetDataPresent(DataFormats.Text) Then
 
             TextBoxUrl.Text = CType(iData.GetData(DataFormats.Text), String)
 

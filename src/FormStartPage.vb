@@ -48,7 +48,7 @@ Public Class FormStartPage
         Dim iData As IDataObject = Clipboard.GetDataObject()
 
         'Determine if the clip board is in the right format
-        If iData.GetDataPresent(DataFormats.Text) Then
+        If iData IsNot Nothing AndAlso iData.GetDataPresent(DataFormats.Text) Then
             TextBoxStartUrl.Text = CType(iData.GetData(DataFormats.Text), String)
 
         Else

@@ -110,6 +110,11 @@ Public Class BrowsingTests
         Assert.Equal("Data in the clipboard is not availble for entry into a textbox", MessageOf(AddressOf Form.ButtonPaste.PerformClick))
         Assert.Equal(Site & "kept", Form.WebBrowser1.Url.ToString())
         Assert.Equal("Kept", Form.WebBrowser1.DocumentTitle)
+
+        ' So with an empty clipboard.
+        Clipboard.Clear()
+        Assert.Equal("Data in the clipboard is not availble for entry into a textbox", MessageOf(AddressOf Form.ButtonPaste.PerformClick))
+        Assert.Equal(Site & "kept", Form.WebBrowser1.Url.ToString())
     End Sub
 
     <Fact>

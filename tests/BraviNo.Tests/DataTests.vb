@@ -43,6 +43,8 @@ Public Class DataTests
         form.ButtonHomepageEdit.PerformClick()
         Clipboard.SetImage(New Bitmap(2, 2))
         Assert.Equal("Data in the clipboard is not availble for entry into a textbox", MessageOf(AddressOf form.ButtonPasteUrl.PerformClick))
+        Clipboard.Clear()
+        Assert.Equal("Data in the clipboard is not availble for entry into a textbox", MessageOf(AddressOf form.ButtonPasteUrl.PerformClick))
         form.TextBoxHomepage.Text = "http://127.0.0.1:1/not-saved"
         form.ButtonExit.PerformClick()
         Assert.False(form.PanelHomepage.Visible)
@@ -79,6 +81,9 @@ Public Class DataTests
         Assert.Equal("http://127.0.0.1:1/pasted", window.TextBoxStartUrl.Text)
         Clipboard.SetImage(New Bitmap(2, 2))
         Assert.Equal("Data in the clipboard is not availble for entry into a textbox", MessageOf(Sub() Click(window.PictureBoxPasteStartUrl)))
+        Clipboard.Clear()
+        Assert.Equal("Data in the clipboard is not availble for entry into a textbox", MessageOf(Sub() Click(window.PictureBoxPasteStartUrl)))
+        Assert.Equal("http://127.0.0.1:1/pasted", window.TextBoxStartUrl.Text)
 
         For Each picture As PictureBox In {window.PictureBoxPasteStartUrl, window.PictureBoxSaveStartPage, window.PictureBoxExit}
             Press(picture)
