@@ -11,6 +11,8 @@ Public Class StartTests
 
         Assert.Equal({1, 1, 1}, {form.WelriDexFavoriteDataSet.StartPage.Rows.Count, form.WelriDexFavoriteDataSet.Favorite.Rows.Count, form.WelriDexFavoriteDataSet.HomePage.Rows.Count})
         Assert.Equal(Screen.PrimaryScreen.Bounds.Width - 168, form.PanelBrowser.Width)
+        ' At the designed scale every button and number label fits the 168 pixels left to the side panel.
+        Assert.All(form.PanelTitle.Controls.Cast(Of Control)(), Sub(control) Assert.InRange(control.Right, 0, 168))
         Assert.Equal("WebBrowser1", form.TextBoxWebBrowser.Text)
         Assert.Equal(0, form.PanelBrowser.Controls.GetChildIndex(form.WebBrowser1))
         Assert.Equal(start, form.WebBrowser1.Url.ToString())
