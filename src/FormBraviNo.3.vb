@@ -188,15 +188,15 @@ Partial Public Class FormBraviNo
     End Sub
     Private Sub ButtonCopyAll_Click(sender As Object, e As EventArgs) Handles ButtonSnapshot.Click
 
-        Dim rec As Rectangle = Me.PanelBrowser.Bounds
+        Dim rec As Rectangle = Rectangle.Intersect(Me.RectangleToScreen(Me.PanelBrowser.Bounds), SystemInformation.VirtualScreen)
         Dim bmp = New Bitmap(rec.Width, rec.Height, PixelFormat.Format32bppArgb)
 
         Dim g = Graphics.FromImage(bmp)
 
-        ' CopyFromScreen reads screen pixels, so the panel bounds are shifted by the form's screen
-        ' location plus fixed offsets. Anything covering that screen area at the moment of capture
+        ' CopyFromScreen reads screen pixels, so the panel bounds are taken on the screen and cut to
+        ' the part that lies on it. Anything covering that screen area at the moment of capture
         ' ends up in the image.
-        g.CopyFromScreen(rec.X + Me.Location.X + 5, rec.Y + Me.Location.Y + 30, 0, 0, rec.Size, CopyPixelOperation.SourceCopy)
+        g.CopyFromScreen(rec.X, rec.Y, 0, 0, rec.Size, CopyPixelOperation.SourceCopy)
         ' The capture stays shown in PictureBox1, in front of the panel, after this handler
         ' returns.
         Me.PictureBox1.Image = bmp

@@ -147,6 +147,12 @@ Public Class BrowsingTests
         Assert.Equal(Form.PanelBrowser.Bounds.Size, Form.PictureBox1.Image.Size)
         Assert.Equal(0, Form.PanelBrowser.Controls.GetChildIndex(Form.PictureBox1))
         Assert.True(Clipboard.ContainsImage())
+
+        ' A main window that fills the whole screen is read no further than the screen's edge.
+        Form.WindowState = FormWindowState.Normal
+        Form.Bounds = Screen.PrimaryScreen.Bounds
+        Assert.Equal("Image saved to clipboard.", MessageOf(AddressOf Form.ButtonSnapshot.PerformClick))
+        Assert.Equal(Form.PanelBrowser.Size, Form.PictureBox1.Image.Size)
     End Sub
 
     <Fact>
