@@ -4,8 +4,10 @@
 // file: and http: addresses for real, keeps a history for Back and Forward, parses each page into
 // its elements (tag name, attributes, text), tracks the active element and the status text, and
 // turns a click on a link into a navigation or, for target="_blank", a new-window request. It runs
-// no script, applies no style and shows only the page's plain text. A drive-letter address
-// (C:\...) is read under the folder that the environment variable WEBKIT_DRIVE_ROOT names.
+// no script and applies no style: it shows the page's plain text, with the page's links as links
+// that a user clicks, and raises the control's DocumentTitleChanged when the page's title has
+// changed. A drive-letter address (C:\...) is read under the folder that the environment variable
+// WEBKIT_DRIVE_ROOT names.
 // Members that nothing calls throw.
 using System;
 using System.Collections;
@@ -13,6 +15,7 @@ using System.Collections.Generic;
 using System.IO;
 using System.Linq;
 using System.Net;
+using System.Reflection;
 using System.Text;
 using System.Text.RegularExpressions;
 using Exception = System.Exception;
@@ -25,7 +28,8 @@ namespace Mono.WebKit
     {
         IntPtr handle;
         Document document;
-        System.Windows.Forms.TextBox text;
+        System.Windows.Forms.LinkLabel view;
+        string title = "";
         readonly List<Uri> history = new List<Uri>();
         int index = -1;
 
@@ -36,8 +40,8 @@ namespace Mono.WebKit
         public IDocument Document { get { return document; } }
         public INavigation Navigation { get { return this; } }
 
-        // The plain text box docks itself, so the control's focus, visibility and size changes need
-        // no work here.
+        // The page's view docks itself, so the control's focus, visibility and size changes need no
+        // work here.
         public void Shutdown() { }
         public void FocusIn(FocusOption focus) { }
         public void FocusOut() { }
@@ -96,13 +100,32 @@ namespace Mono.WebKit
             var control = System.Windows.Forms.Control.FromHandle(handle) as System.Windows.Forms.WebBrowser;
             if (control == null) return;
             control.Document.ToString();
-            // The only drawing the stand-in does: the page's plain text.
-            if (text == null)
+            // Mono's control never raises DocumentTitleChanged itself.
+            if (document.Title != title)
             {
-                text = new System.Windows.Forms.TextBox { Multiline = true, ReadOnly = true, Dock = System.Windows.Forms.DockStyle.Fill, ScrollBars = System.Windows.Forms.ScrollBars.Vertical };
-                control.Controls.Add(text);
+                title = document.Title;
+                typeof(System.Windows.Forms.WebBrowser).GetMethod("OnDocumentTitleChanged", BindingFlags.Instance | BindingFlags.NonPublic).Invoke(control, new object[] { EventArgs.Empty });
             }
-            text.Text = document.PlainText();
+            // The only drawing the stand-in does: the page's plain text, its links as links.
+            if (view == null)
+            {
+                view = new System.Windows.Forms.LinkLabel { AutoSize = true, UseMnemonic = false };
+                view.LinkClicked += (sender, e) => Click((Element)e.Link.LinkData);
+                var scroll = new System.Windows.Forms.Panel { AutoScroll = true, Dock = System.Windows.Forms.DockStyle.Fill };
+                scroll.Controls.Add(view);
+                control.Controls.Add(scroll);
+            }
+            var links = new List<Tuple<Element, int, int>>();
+            view.Text = document.PlainText(links);
+            view.Links.Clear();
+            int end = 0;
+            // Links that overlap one before them (a link inside a link) are left plain.
+            foreach (var link in links)
+                if (link.Item2 >= end && link.Item3 > 0)
+                {
+                    view.Links.Add(link.Item2, link.Item3, link.Item1);
+                    end = link.Item2 + link.Item3;
+                }
         }
 
         static string Fetch(Uri uri)
@@ -267,14 +290,29 @@ namespace Mono.WebKit
             while (open.Count > 0) open.Pop().End(Source.Length, Source.Length);
         }
 
-        // The body's text with a line for each block, as it would read on screen.
-        internal string PlainText()
+        // The body's text with a line for each block, as it would read on screen; links gets each
+        // link with an href, with where its text starts in that text and its length.
+        internal string PlainText(List<Tuple<Element, int, int>> links)
         {
             var body = (Element)(Body ?? DocumentElement);
-            string text = Hidden.Replace(body.InnerHTML, "");
+            var anchors = body.All.Cast<Element>().Where(e => e.TagName == "A" && e.HasAttribute("href")).ToList();
+            // Each link's start and the end of its text are marked, last first so that the places
+            // before them stay where they are.
+            var html = new StringBuilder(body.InnerHTML);
+            foreach (var mark in anchors.Select(a => Tuple.Create(a.start, '\u0001')).Concat(anchors.Select(a => Tuple.Create(a.innerEnd, '\u0002'))).OrderByDescending(m => m.Item1))
+                html.Insert(mark.Item1 - body.innerStart, mark.Item2);
+            string text = Hidden.Replace(html.ToString(), "");
             text = Regex.Replace(text, @"<(br|/?p|/?div|/?h\d|/?li|/?ul|/?tr)\b[^>]*>", "\n", RegexOptions.IgnoreCase);
             text = WebUtility.HtmlDecode(Regex.Replace(text, "<[^>]*>", ""));
-            return string.Join("\r\n", text.Split('\n').Select(line => Regex.Replace(line, @"\s+", " ").Trim()).Where(line => line != ""));
+            text = string.Join("\r\n", text.Split('\n').Select(line => Regex.Replace(line, @"\s+", " ").Trim()).Where(line => line != ""));
+            var plain = new StringBuilder();
+            var open = new Stack<Tuple<Element, int>>();
+            int next = 0;
+            foreach (char c in text)
+                if (c == '\u0001') open.Push(Tuple.Create(anchors[next++], plain.Length));
+                else if (c == '\u0002') { var a = open.Pop(); links.Add(Tuple.Create(a.Item1, a.Item2, plain.Length - a.Item2)); }
+                else plain.Append(c);
+            return plain.ToString();
         }
 
         internal WebBrowser Engine { get { return engine; } }
@@ -321,8 +359,9 @@ namespace Mono.WebKit
         readonly Document owner;
         readonly Element parent;
         readonly List<Element> children = new List<Element>();
-        readonly int start, innerStart;
-        int innerEnd, end;
+        internal readonly int start, innerStart;
+        internal int innerEnd;
+        int end;
         internal readonly Dictionary<string, string> AttributeValues = new Dictionary<string, string>(StringComparer.OrdinalIgnoreCase);
 
         public Element(Document owner, string tagName, int start, int innerStart, Element parent)

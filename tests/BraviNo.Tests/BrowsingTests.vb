@@ -174,11 +174,11 @@ Public Class BrowsingTests
     <Fact>
     Public Sub PopUp_LoadsInTheFirstBlankSlotElseInANewMainWindow()
         Dim target As String = Page("/popup", "Pop-up")
-        Dim opener As String = Page("/opener", "Opener", "<a id=""link"" href=""popup"" target=""_blank"">open</a>")
+        Dim opener As String = Page("/opener", "Opener", "<a href=""popup"" target=""_blank"">open</a>")
         Form.WebBrowser1.Navigate(opener)
         Form.WebBrowser2.Navigate(opener)
 
-        Form.WebBrowser1.Document.GetElementById("link").RaiseEvent("onclick")
+        ClickLink(Form.WebBrowser1, "open")
 
         Assert.Equal(target, Form.WebBrowser3.Url.ToString())
         Assert.Equal(opener, Form.WebBrowser1.Url.ToString())
@@ -186,7 +186,7 @@ Public Class BrowsingTests
         For Each slot As WebBrowser In Slots()
             slot.Navigate(opener)
         Next
-        Form.WebBrowser7.Document.GetElementById("link").RaiseEvent("onclick")
+        ClickLink(Form.WebBrowser7, "open")
 
         Dim opened As FormBraviNo = Application.OpenForms.OfType(Of FormBraviNo)().Single(Function(f) f IsNot Form)
         Assert.Equal(target, opened.WebBrowser1.Url.ToString())
@@ -250,13 +250,15 @@ Public Class BrowsingTests
     <Fact>
     Public Sub LinkClick_FollowsALinkInTheSameSlotAndShowsItInTheStatusText()
         Dim target As String = Page("/followed", "Followed")
-        Form.WebBrowser2.Navigate(Page("/links", "Links", "<p>text</p><a id=""link"" href=""followed"">go</a>"))
+        Form.WebBrowser2.Navigate(Page("/links", "Links", "<p>text</p><a href=""followed"">go</a>"))
 
-        Form.WebBrowser2.Document.GetElementById("link").RaiseEvent("onclick")
+        ClickLink(Form.WebBrowser2, "go")
 
         Assert.Equal(target, Form.WebBrowser2.Url.ToString())
         Assert.Equal(target, Form.WebBrowser2.StatusText)
         Assert.Equal("Followed", Form.WebBrowser2.DocumentTitle)
+        ' The slot's caption follows its page's title without the slot's button being clicked.
+        Assert.Equal("Followed", Form.ButtonWebBrowser2.Text)
         Assert.Equal("about:blank", Form.WebBrowser3.Url.ToString())
     End Sub
 End Class
