@@ -757,6 +757,7 @@ Partial Class FormBraviNo
         Me.Label12.Size = New System.Drawing.Size(18, 19)
         Me.Label12.TabIndex = 20
         Me.Label12.Text = "0"
+        Me.Label12.UseCompatibleTextRendering = True
         '
         'Label11
         '
@@ -769,6 +770,7 @@ Partial Class FormBraviNo
         Me.Label11.Size = New System.Drawing.Size(18, 19)
         Me.Label11.TabIndex = 19
         Me.Label11.Text = "9"
+        Me.Label11.UseCompatibleTextRendering = True
         '
         'Label1
         '
@@ -781,6 +783,7 @@ Partial Class FormBraviNo
         Me.Label1.Size = New System.Drawing.Size(18, 19)
         Me.Label1.TabIndex = 12
         Me.Label1.Text = "1"
+        Me.Label1.UseCompatibleTextRendering = True
         '
         'Label10
         '
@@ -793,6 +796,7 @@ Partial Class FormBraviNo
         Me.Label10.Size = New System.Drawing.Size(18, 19)
         Me.Label10.TabIndex = 18
         Me.Label10.Text = "8"
+        Me.Label10.UseCompatibleTextRendering = True
         '
         'Label9
         '
@@ -805,6 +809,7 @@ Partial Class FormBraviNo
         Me.Label9.Size = New System.Drawing.Size(18, 19)
         Me.Label9.TabIndex = 14
         Me.Label9.Text = "7"
+        Me.Label9.UseCompatibleTextRendering = True
         '
         'Label8
         '
@@ -817,6 +822,7 @@ Partial Class FormBraviNo
         Me.Label8.Size = New System.Drawing.Size(18, 19)
         Me.Label8.TabIndex = 17
         Me.Label8.Text = "6"
+        Me.Label8.UseCompatibleTextRendering = True
         '
         'Label7
         '
@@ -829,6 +835,7 @@ Partial Class FormBraviNo
         Me.Label7.Size = New System.Drawing.Size(18, 19)
         Me.Label7.TabIndex = 16
         Me.Label7.Text = "5"
+        Me.Label7.UseCompatibleTextRendering = True
         '
         'Label6
         '
@@ -841,6 +848,7 @@ Partial Class FormBraviNo
         Me.Label6.Size = New System.Drawing.Size(18, 19)
         Me.Label6.TabIndex = 15
         Me.Label6.Text = "4"
+        Me.Label6.UseCompatibleTextRendering = True
         '
         'Label5
         '
@@ -853,6 +861,7 @@ Partial Class FormBraviNo
         Me.Label5.Size = New System.Drawing.Size(18, 19)
         Me.Label5.TabIndex = 14
         Me.Label5.Text = "3"
+        Me.Label5.UseCompatibleTextRendering = True
         '
         'Label4
         '
@@ -865,6 +874,7 @@ Partial Class FormBraviNo
         Me.Label4.Size = New System.Drawing.Size(18, 19)
         Me.Label4.TabIndex = 13
         Me.Label4.Text = "2"
+        Me.Label4.UseCompatibleTextRendering = True
         '
         'ButtonWebBrowser10
         '
