@@ -118,6 +118,9 @@ namespace Mono.WebKit
             var links = new List<Tuple<Element, int, int>>();
             view.Text = document.PlainText(links);
             view.Links.Clear();
+            // Mono's LinkLabel keeps the index of the link last focused or pressed when its links
+            // change, and reads it when it loses the focus or is pressed again.
+            typeof(System.Windows.Forms.LinkLabel).GetField("focused_index", BindingFlags.Instance | BindingFlags.NonPublic).SetValue(view, -1);
             int end = 0;
             // Links that overlap one before them (a link inside a link) are left plain.
             foreach (var link in links)

@@ -260,5 +260,7 @@ Public Class BrowsingTests
         ' The slot's caption follows its page's title without the slot's button being clicked.
         Assert.Equal("Followed", Form.ButtonWebBrowser2.Text)
         Assert.Equal("about:blank", Form.WebBrowser3.Url.ToString())
+        ' The user's next click takes the focus from the page, which has no links now.
+        Assert.True(Form.ButtonGo.Focus())
     End Sub
 End Class

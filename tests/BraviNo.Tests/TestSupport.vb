@@ -118,9 +118,13 @@ Public Module TestSupport
         Raise(control, "OnMouseLeave", EventArgs.Empty)
     End Sub
 
-    ''' <summary>Clicks the link that shows this text on the slot's page, as a user's click does.</summary>
+    ''' <summary>
+    ''' Clicks the link that shows this text on the slot's page, as a user's click does: the page's
+    ''' view takes the focus first.
+    ''' </summary>
     Public Sub ClickLink(slot As WebBrowser, text As String)
         Dim view As LinkLabel = slot.Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.OfType(Of LinkLabel)()).Single()
+        view.Focus()
         Dim link As LinkLabel.Link = view.Links.Cast(Of LinkLabel.Link)().Single(Function(l) view.Text.Substring(l.Start, l.Length) = text)
         GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(view, {New LinkLabelLinkClickedEventArgs(link)})
     End Sub
