@@ -373,11 +373,11 @@ Partial Public Class FormBraviNo
     End Sub
 
     ''' <summary>
-    ''' Clipboard.SetText rejects an empty string, so clicking Copy with an empty address box raises
-    ''' an exception.
+    ''' Clipboard.SetText rejects an empty string, so clicking Copy with an empty address box leaves
+    ''' the clipboard as it is.
     ''' </summary>
     Private Sub ButtonCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCopy.Click
-        Clipboard.SetText(TextBoxUrl.Text)
+        If TextBoxUrl.Text <> "" Then Clipboard.SetText(TextBoxUrl.Text)
     End Sub
 
     Private Sub ButtonPaste_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPaste.Click

@@ -100,6 +100,9 @@ Public Class BrowsingTests
         Assert.Equal(address, Clipboard.GetText())
 
         Form.TextBoxUrl.Text = ""
+        ' Copy with an empty box leaves the clipboard as it is.
+        Form.ButtonCopy.PerformClick()
+        Assert.Equal(address, Clipboard.GetText())
         Form.ButtonPaste.PerformClick()
         Assert.Equal(address, Form.TextBoxUrl.Text)
         Assert.Equal(address, Form.WebBrowser1.Url.ToString())
