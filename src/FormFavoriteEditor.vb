@@ -11,6 +11,7 @@ Public Class FormFavoriteEditor
         Me.Validate()
         Me.FavoriteBindingSource.EndEdit()
         Me.FavoriteTableAdapter.Update(Me.WelriDexFavoriteDataSet.Favorite)
+        If Err.Number <> 0 Then MsgBox("Favorites not saved: " & Err.Description)
     End Sub
 
     Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles PictureBox4.Click

@@ -26,13 +26,14 @@ Public Class FormStartPage
     End Sub
 
     Private Sub PictureBoxSaveStartPage_Click(sender As System.Object, e As System.EventArgs) Handles PictureBoxSaveStartPage.Click
-        ' Any error is passed over, so the form closes whether or not Update succeeded.
+        ' An error is shown and the form stays open; it closes only when Update succeeded.
         On Error Resume Next
         ' Validate, then EndEdit, must run before Update, or the typed address never reaches the
         ' row and Update finds no change.
         Me.Validate()
         Me.StartPageBindingSource.EndEdit()
         Me.StartPageTableAdapter.Update(Me.WelriDexFavoriteDataSet.StartPage)
+        If Err.Number <> 0 Then MsgBox("Start page not saved: " & Err.Description) : Exit Sub
         Me.Close()
     End Sub
 

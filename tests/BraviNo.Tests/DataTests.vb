@@ -117,6 +117,11 @@ Public Class DataTests
         editor.TextBoxTitle.Text = "Renamed"
         editor.SaveToolStripButton.PerformClick()
         Assert.Equal({"Old http://127.0.0.1:1/old", "Renamed " & address}, Query(Database, "SELECT Title || ' ' || Url FROM Favorite ORDER BY ID"))
+
+        ' A save that fails says so: here the favourite was deleted elsewhere, so its change finds no row.
+        Query(Database, "DELETE FROM Favorite WHERE Title = 'Renamed'")
+        editor.TextBoxTitle.Text = "Lost"
+        Assert.StartsWith("Favorites not saved: ", MessageOf(AddressOf editor.SaveToolStripButton.PerformClick))
     End Sub
 
     <Fact>
