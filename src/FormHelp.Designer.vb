@@ -34,7 +34,7 @@ Partial Class FormHelp
         Me.WebBrowser1.Name = "WebBrowser1"
         Me.WebBrowser1.Size = New System.Drawing.Size(684, 661)
         Me.WebBrowser1.TabIndex = 0
-        Me.WebBrowser1.Url = New System.Uri("C:\WelriDex\BraviNo\WelriDex Browser Help.html", System.UriKind.Absolute)
+        Me.WebBrowser1.Url = New System.Uri(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WelriDex Browser Help.html"), System.UriKind.Absolute)
         '
         'FormHelp
         '

@@ -6,8 +6,7 @@
 // turns a click on a link into a navigation or, for target="_blank", a new-window request. It runs
 // no script and applies no style: it shows the page's plain text, with the page's links as links
 // that a user clicks, and raises the control's DocumentTitleChanged when the page's title has
-// changed. A drive-letter address (C:\...) is read under the folder that the environment variable
-// WEBKIT_DRIVE_ROOT names.
+// changed.
 // Members that nothing calls throw.
 using System;
 using System.Collections;
@@ -140,7 +139,7 @@ namespace Mono.WebKit
                     case "about":
                         return "";
                     case "file":
-                        return File.ReadAllText(LocalPath(uri));
+                        return File.ReadAllText(uri.LocalPath);
                     case "http":
                     case "https":
                         using (var client = new WebClient { Encoding = Encoding.UTF8 })
@@ -154,14 +153,6 @@ namespace Mono.WebKit
                 // Like a browser's error page: the address stays, the page tells what went wrong.
                 return "<html><head><title>" + WebUtility.HtmlEncode(uri.ToString()) + "</title></head><body>" + WebUtility.HtmlEncode(e.Message) + "</body></html>";
             }
-        }
-
-        static string LocalPath(Uri uri)
-        {
-            string path = Uri.UnescapeDataString(uri.AbsolutePath);
-            Match drive = Regex.Match(path, @"^/?[A-Za-z]:/(.*)$");
-            if (!drive.Success) return uri.LocalPath;
-            return Path.Combine(Environment.GetEnvironmentVariable("WEBKIT_DRIVE_ROOT") ?? "/", drive.Groups[1].Value);
         }
 
         // A user's click on an element: it becomes the active element, and a link either asks for
