@@ -197,8 +197,10 @@ Partial Public Class FormBraviNo
         ' the part that lies on it. Anything covering that screen area at the moment of capture
         ' ends up in the image.
         g.CopyFromScreen(rec.X, rec.Y, 0, 0, rec.Size, CopyPixelOperation.SourceCopy)
+        g.Dispose()
         ' The capture stays shown in PictureBox1, in front of the panel, after this handler
-        ' returns.
+        ' returns; the capture it showed before is released.
+        If Me.PictureBox1.Image IsNot Nothing Then Me.PictureBox1.Image.Dispose()
         Me.PictureBox1.Image = bmp
         Me.PictureBox1.BringToFront()
 
