@@ -51,7 +51,7 @@ namespace Mono.WebKit
         public void Go(string url)
         {
             string address = string.IsNullOrEmpty(url) ? "about:blank" : url.Trim();
-            if (!address.Contains("://") && !address.StartsWith("about:", StringComparison.OrdinalIgnoreCase) && !Regex.IsMatch(address, @"^[A-Za-z]:[\\/]"))
+            if (!address.Contains("://") && !address.StartsWith("about:", StringComparison.OrdinalIgnoreCase))
                 address = "http://" + address;
             Uri uri;
             if (!Uri.TryCreate(address, UriKind.Absolute, out uri))
