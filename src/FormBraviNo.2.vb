@@ -2,10 +2,9 @@ Partial Public Class FormBraviNo
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' This runs on ButtonHome clicks through its Handles clause, whatever its own name says. It
-    ''' sends the selected slot to the address typed or pasted into TextBoxHomepage.
+    ''' Sends the selected slot to the address typed or pasted into TextBoxHomepage.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHome.Click
+    Private Sub ButtonHome_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHome.Click
         Dim home As String
         Dim valueOf As String
         home = TextBoxHomepage.Text

@@ -186,7 +186,7 @@ Partial Public Class FormBraviNo
         End Select
 
     End Sub
-    Private Sub ButtonCopyAll_Click(sender As Object, e As EventArgs) Handles ButtonSnapshot.Click
+    Private Sub ButtonSnapshot_Click(sender As Object, e As EventArgs) Handles ButtonSnapshot.Click
 
         Dim rec As Rectangle = Rectangle.Intersect(Me.RectangleToScreen(Me.PanelBrowser.Bounds), SystemInformation.VirtualScreen)
         Dim bmp = New Bitmap(rec.Width, rec.Height, PixelFormat.Format32bppArgb)
@@ -212,19 +212,19 @@ Partial Public Class FormBraviNo
 
     End Sub
 
-    Private Sub ButtonCapture_MouseDown(sender As Object, e As MouseEventArgs) Handles ButtonSnapshot.MouseDown
+    Private Sub ButtonSnapshot_MouseDown(sender As Object, e As MouseEventArgs) Handles ButtonSnapshot.MouseDown
 
         ' The button stays red while pressed and turns light green on release.
         Me.ButtonSnapshot.BackColor = Color.Red
 
     End Sub
 
-    Private Sub ButtonCapture_MouseUp(sender As Object, e As MouseEventArgs) Handles ButtonSnapshot.MouseUp
+    Private Sub ButtonSnapshot_MouseUp(sender As Object, e As MouseEventArgs) Handles ButtonSnapshot.MouseUp
 
         Me.ButtonSnapshot.BackColor = Color.LightGreen
 
     End Sub
-    Private Sub ButtoFavorite_Click(sender As Object, e As EventArgs) Handles ButtonFavorite.Click
+    Private Sub ButtonFavorite_Click(sender As Object, e As EventArgs) Handles ButtonFavorite.Click
 
         ' The table is refilled from the database each time the panel opens, so favourites saved
         ' in the editor appear.

@@ -108,7 +108,7 @@ Partial Public Class FormBraviNo
     End Sub
 
     'Save Home Page; set to visible false & bind edits with table adaptor to save updates
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles ButtonSaveHomePage.Click
+    Private Sub ButtonSaveHomePage_Click(sender As Object, e As EventArgs) Handles ButtonSaveHomePage.Click
         ' Validate commits the pending text box edit and EndEdit closes the current row edit, so
         ' both must run before Update. Without them the typed address never reaches the DataTable
         ' and Update writes nothing.
