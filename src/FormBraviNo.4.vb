@@ -12,15 +12,15 @@ Partial Public Class FormBraviNo
         e.Cancel = True
         ' The focused element is taken to be the link that was clicked, and its href is the target
         ' address.
-        Dim TextBoxUrl2 As String = WebBrowser2.Document.ActiveElement.GetAttribute("href").ToString
-        If TextBoxUrl2 = "" Then
+        Dim strTarget As String = WebBrowser2.Document.ActiveElement.GetAttribute("href").ToString
+        If strTarget = "" Then
             ' When the focused element has no href, the status text is used instead. That text
             ' normally shows the address of the link under the pointer.
-            TextBoxUrl2 = WebBrowser2.StatusText
+            strTarget = WebBrowser2.StatusText
         End If
         ' If neither source gives an address, there is nothing to load, and the request is
         ' dropped.
-        If TextBoxUrl2 = "" Then
+        If strTarget = "" Then
             Return
         End If
         ' A pane counts as free only while its address text is exactly this string.
@@ -31,34 +31,34 @@ Partial Public Class FormBraviNo
         ' panes 3 and 7 blank, the link loads in pane 3 and pane 7 stays blank.
         Select Case UrlBlank
             Case WebBrowser1.Url.ToString
-                WebBrowser1.Navigate(TextBoxUrl2)
+                WebBrowser1.Navigate(strTarget)
             ' The requesting pane can also be chosen, but only while its own address is still the
             ' blank one.
             Case WebBrowser2.Url.ToString
-                WebBrowser2.Navigate(TextBoxUrl2)
+                WebBrowser2.Navigate(strTarget)
             Case WebBrowser3.Url.ToString
-                WebBrowser3.Navigate(TextBoxUrl2)
+                WebBrowser3.Navigate(strTarget)
             Case WebBrowser4.Url.ToString
-                WebBrowser4.Navigate(TextBoxUrl2)
+                WebBrowser4.Navigate(strTarget)
             Case WebBrowser5.Url.ToString
-                WebBrowser5.Navigate(TextBoxUrl2)
+                WebBrowser5.Navigate(strTarget)
             Case WebBrowser6.Url.ToString
-                WebBrowser6.Navigate(TextBoxUrl2)
+                WebBrowser6.Navigate(strTarget)
             Case WebBrowser7.Url.ToString
-                WebBrowser7.Navigate(TextBoxUrl2)
+                WebBrowser7.Navigate(strTarget)
             Case WebBrowser8.Url.ToString
-                WebBrowser8.Navigate(TextBoxUrl2)
+                WebBrowser8.Navigate(strTarget)
             Case WebBrowser9.Url.ToString
-                WebBrowser9.Navigate(TextBoxUrl2)
+                WebBrowser9.Navigate(strTarget)
             Case WebBrowser10.Url.ToString
-                WebBrowser10.Navigate(TextBoxUrl2)
+                WebBrowser10.Navigate(strTarget)
             ' No pane is blank, so a whole new browser window is created and its first pane loads
             ' the link. Every overflow creates another window; an earlier overflow window is never
             ' reused.
             Case Else
                 Dim fnew As New FormBraviNo()
                 fnew.Show()
-                fnew.WebBrowser1.Navigate(TextBoxUrl2)
+                fnew.WebBrowser1.Navigate(strTarget)
         End Select
     End Sub
 
@@ -67,39 +67,39 @@ Partial Public Class FormBraviNo
     ''' </summary>
     Private Sub webbrowser3_NewWindow(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles WebBrowser3.NewWindow
         e.Cancel = True
-        Dim TextBoxUrl3 As String = WebBrowser3.Document.ActiveElement.GetAttribute("href").ToString
-        If TextBoxUrl3 = "" Then
-            TextBoxUrl3 = WebBrowser3.StatusText
+        Dim strTarget As String = WebBrowser3.Document.ActiveElement.GetAttribute("href").ToString
+        If strTarget = "" Then
+            strTarget = WebBrowser3.StatusText
         End If
-        If TextBoxUrl3 = "" Then
+        If strTarget = "" Then
             Return
         End If
         Dim UrlBlank As String = "about:blank"
         Select Case UrlBlank
             Case WebBrowser1.Url.ToString
-                WebBrowser1.Navigate(TextBoxUrl3)
+                WebBrowser1.Navigate(strTarget)
             Case WebBrowser2.Url.ToString
-                WebBrowser2.Navigate(TextBoxUrl3)
+                WebBrowser2.Navigate(strTarget)
             Case WebBrowser3.Url.ToString
-                WebBrowser3.Navigate(TextBoxUrl3)
+                WebBrowser3.Navigate(strTarget)
             Case WebBrowser4.Url.ToString
-                WebBrowser4.Navigate(TextBoxUrl3)
+                WebBrowser4.Navigate(strTarget)
             Case WebBrowser5.Url.ToString
-                WebBrowser5.Navigate(TextBoxUrl3)
+                WebBrowser5.Navigate(strTarget)
             Case WebBrowser6.Url.ToString
-                WebBrowser6.Navigate(TextBoxUrl3)
+                WebBrowser6.Navigate(strTarget)
             Case WebBrowser7.Url.ToString
-                WebBrowser7.Navigate(TextBoxUrl3)
+                WebBrowser7.Navigate(strTarget)
             Case WebBrowser8.Url.ToString
-                WebBrowser8.Navigate(TextBoxUrl3)
+                WebBrowser8.Navigate(strTarget)
             Case WebBrowser9.Url.ToString
-                WebBrowser9.Navigate(TextBoxUrl3)
+                WebBrowser9.Navigate(strTarget)
             Case WebBrowser10.Url.ToString
-                WebBrowser10.Navigate(TextBoxUrl3)
+                WebBrowser10.Navigate(strTarget)
             Case Else
                 Dim fnew As New FormBraviNo()
                 fnew.Show()
-                fnew.WebBrowser1.Navigate(TextBoxUrl3)
+                fnew.WebBrowser1.Navigate(strTarget)
         End Select
 
     End Sub
@@ -110,39 +110,39 @@ Partial Public Class FormBraviNo
     Private Sub webbrowser4_NewWindow(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles WebBrowser4.NewWindow
         e.Cancel = True
 
-        Dim TextBoxUrl4 As String = WebBrowser4.Document.ActiveElement.GetAttribute("href").ToString
-        If TextBoxUrl4 = "" Then
-            TextBoxUrl4 = WebBrowser4.StatusText
+        Dim strTarget As String = WebBrowser4.Document.ActiveElement.GetAttribute("href").ToString
+        If strTarget = "" Then
+            strTarget = WebBrowser4.StatusText
         End If
-        If TextBoxUrl4 = "" Then
+        If strTarget = "" Then
             Return
         End If
         Dim UrlBlank As String = "about:blank"
         Select Case UrlBlank
             Case WebBrowser1.Url.ToString
-                WebBrowser1.Navigate(TextBoxUrl4)
+                WebBrowser1.Navigate(strTarget)
             Case WebBrowser2.Url.ToString
-                WebBrowser2.Navigate(TextBoxUrl4)
+                WebBrowser2.Navigate(strTarget)
             Case WebBrowser3.Url.ToString
-                WebBrowser3.Navigate(TextBoxUrl4)
+                WebBrowser3.Navigate(strTarget)
             Case WebBrowser4.Url.ToString
-                WebBrowser4.Navigate(TextBoxUrl4)
+                WebBrowser4.Navigate(strTarget)
             Case WebBrowser5.Url.ToString
-                WebBrowser5.Navigate(TextBoxUrl4)
+                WebBrowser5.Navigate(strTarget)
             Case WebBrowser6.Url.ToString
-                WebBrowser6.Navigate(TextBoxUrl4)
+                WebBrowser6.Navigate(strTarget)
             Case WebBrowser7.Url.ToString
-                WebBrowser7.Navigate(TextBoxUrl4)
+                WebBrowser7.Navigate(strTarget)
             Case WebBrowser8.Url.ToString
-                WebBrowser8.Navigate(TextBoxUrl4)
+                WebBrowser8.Navigate(strTarget)
             Case WebBrowser9.Url.ToString
-                WebBrowser9.Navigate(TextBoxUrl4)
+                WebBrowser9.Navigate(strTarget)
             Case WebBrowser10.Url.ToString
-                WebBrowser10.Navigate(TextBoxUrl4)
+                WebBrowser10.Navigate(strTarget)
             Case Else
                 Dim fnew As New FormBraviNo()
                 fnew.Show()
-                fnew.WebBrowser1.Navigate(TextBoxUrl4)
+                fnew.WebBrowser1.Navigate(strTarget)
         End Select
 
     End Sub
@@ -153,39 +153,39 @@ Partial Public Class FormBraviNo
     Private Sub webbrowser5_NewWindow(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles WebBrowser5.NewWindow
         e.Cancel = True
 
-        Dim TextBoxUrl5 As String = WebBrowser5.Document.ActiveElement.GetAttribute("href").ToString
-        If TextBoxUrl5 = "" Then
-            TextBoxUrl5 = WebBrowser5.StatusText
+        Dim strTarget As String = WebBrowser5.Document.ActiveElement.GetAttribute("href").ToString
+        If strTarget = "" Then
+            strTarget = WebBrowser5.StatusText
         End If
-        If TextBoxUrl5 = "" Then
+        If strTarget = "" Then
             Return
         End If
         Dim UrlBlank As String = "about:blank"
         Select Case UrlBlank
             Case WebBrowser1.Url.ToString
-                WebBrowser1.Navigate(TextBoxUrl5)
+                WebBrowser1.Navigate(strTarget)
             Case WebBrowser2.Url.ToString
-                WebBrowser2.Navigate(TextBoxUrl5)
+                WebBrowser2.Navigate(strTarget)
             Case WebBrowser3.Url.ToString
-                WebBrowser3.Navigate(TextBoxUrl5)
+                WebBrowser3.Navigate(strTarget)
             Case WebBrowser4.Url.ToString
-                WebBrowser4.Navigate(TextBoxUrl5)
+                WebBrowser4.Navigate(strTarget)
             Case WebBrowser5.Url.ToString
-                WebBrowser5.Navigate(TextBoxUrl5)
+                WebBrowser5.Navigate(strTarget)
             Case WebBrowser6.Url.ToString
-                WebBrowser6.Navigate(TextBoxUrl5)
+                WebBrowser6.Navigate(strTarget)
             Case WebBrowser7.Url.ToString
-                WebBrowser7.Navigate(TextBoxUrl5)
+                WebBrowser7.Navigate(strTarget)
             Case WebBrowser8.Url.ToString
-                WebBrowser8.Navigate(TextBoxUrl5)
+                WebBrowser8.Navigate(strTarget)
             Case WebBrowser9.Url.ToString
-                WebBrowser9.Navigate(TextBoxUrl5)
+                WebBrowser9.Navigate(strTarget)
             Case WebBrowser10.Url.ToString
-                WebBrowser10.Navigate(TextBoxUrl5)
+                WebBrowser10.Navigate(strTarget)
             Case Else
                 Dim fnew As New FormBraviNo()
                 fnew.Show()
-                fnew.WebBrowser1.Navigate(TextBoxUrl5)
+                fnew.WebBrowser1.Navigate(strTarget)
         End Select
 
     End Sub
@@ -196,39 +196,39 @@ Partial Public Class FormBraviNo
     Private Sub webbrowser6_NewWindow(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles WebBrowser6.NewWindow
         e.Cancel = True
 
-        Dim TextBoxUrl6 As String = WebBrowser6.Document.ActiveElement.GetAttribute("href").ToString
-        If TextBoxUrl6 = "" Then
-            TextBoxUrl6 = WebBrowser6.StatusText
+        Dim strTarget As String = WebBrowser6.Document.ActiveElement.GetAttribute("href").ToString
+        If strTarget = "" Then
+            strTarget = WebBrowser6.StatusText
         End If
-        If TextBoxUrl6 = "" Then
+        If strTarget = "" Then
             Return
         End If
         Dim UrlBlank As String = "about:blank"
         Select Case UrlBlank
             Case WebBrowser1.Url.ToString
-                WebBrowser1.Navigate(TextBoxUrl6)
+                WebBrowser1.Navigate(strTarget)
             Case WebBrowser2.Url.ToString
-                WebBrowser2.Navigate(TextBoxUrl6)
+                WebBrowser2.Navigate(strTarget)
             Case WebBrowser3.Url.ToString
-                WebBrowser3.Navigate(TextBoxUrl6)
+                WebBrowser3.Navigate(strTarget)
             Case WebBrowser4.Url.ToString
-                WebBrowser4.Navigate(TextBoxUrl6)
+                WebBrowser4.Navigate(strTarget)
             Case WebBrowser5.Url.ToString
-                WebBrowser5.Navigate(TextBoxUrl6)
+                WebBrowser5.Navigate(strTarget)
             Case WebBrowser6.Url.ToString
-                WebBrowser6.Navigate(TextBoxUrl6)
+                WebBrowser6.Navigate(strTarget)
             Case WebBrowser7.Url.ToString
-                WebBrowser7.Navigate(TextBoxUrl6)
+                WebBrowser7.Navigate(strTarget)
             Case WebBrowser8.Url.ToString
-                WebBrowser8.Navigate(TextBoxUrl6)
+                WebBrowser8.Navigate(strTarget)
             Case WebBrowser9.Url.ToString
-                WebBrowser9.Navigate(TextBoxUrl6)
+                WebBrowser9.Navigate(strTarget)
             Case WebBrowser10.Url.ToString
-                WebBrowser10.Navigate(TextBoxUrl6)
+                WebBrowser10.Navigate(strTarget)
             Case Else
                 Dim fnew As New FormBraviNo()
                 fnew.Show()
-                fnew.WebBrowser1.Navigate(TextBoxUrl6)
+                fnew.WebBrowser1.Navigate(strTarget)
         End Select
     End Sub
 
@@ -238,39 +238,39 @@ Partial Public Class FormBraviNo
     Private Sub webbrowser7_NewWindow(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles WebBrowser7.NewWindow
         e.Cancel = True
 
-        Dim TextBoxUrl7 As String = WebBrowser7.Document.ActiveElement.GetAttribute("href").ToString
-        If TextBoxUrl7 = "" Then
-            TextBoxUrl7 = WebBrowser7.StatusText
+        Dim strTarget As String = WebBrowser7.Document.ActiveElement.GetAttribute("href").ToString
+        If strTarget = "" Then
+            strTarget = WebBrowser7.StatusText
         End If
-        If TextBoxUrl7 = "" Then
+        If strTarget = "" Then
             Return
         End If
         Dim UrlBlank As String = "about:blank"
         Select Case UrlBlank
             Case WebBrowser1.Url.ToString
-                WebBrowser1.Navigate(TextBoxUrl7)
+                WebBrowser1.Navigate(strTarget)
             Case WebBrowser2.Url.ToString
-                WebBrowser2.Navigate(TextBoxUrl7)
+                WebBrowser2.Navigate(strTarget)
             Case WebBrowser3.Url.ToString
-                WebBrowser3.Navigate(TextBoxUrl7)
+                WebBrowser3.Navigate(strTarget)
             Case WebBrowser4.Url.ToString
-                WebBrowser4.Navigate(TextBoxUrl7)
+                WebBrowser4.Navigate(strTarget)
             Case WebBrowser5.Url.ToString
-                WebBrowser5.Navigate(TextBoxUrl7)
+                WebBrowser5.Navigate(strTarget)
             Case WebBrowser6.Url.ToString
-                WebBrowser6.Navigate(TextBoxUrl7)
+                WebBrowser6.Navigate(strTarget)
             Case WebBrowser7.Url.ToString
-                WebBrowser7.Navigate(TextBoxUrl7)
+                WebBrowser7.Navigate(strTarget)
             Case WebBrowser8.Url.ToString
-                WebBrowser8.Navigate(TextBoxUrl7)
+                WebBrowser8.Navigate(strTarget)
             Case WebBrowser9.Url.ToString
-                WebBrowser9.Navigate(TextBoxUrl7)
+                WebBrowser9.Navigate(strTarget)
             Case WebBrowser10.Url.ToString
-                WebBrowser10.Navigate(TextBoxUrl7)
+                WebBrowser10.Navigate(strTarget)
             Case Else
                 Dim fnew As New FormBraviNo()
                 fnew.Show()
-                fnew.WebBrowser1.Navigate(TextBoxUrl7)
+                fnew.WebBrowser1.Navigate(strTarget)
         End Select
 
     End Sub
@@ -281,39 +281,39 @@ Partial Public Class FormBraviNo
     Private Sub webbrowser8_NewWindow(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles WebBrowser8.NewWindow
         e.Cancel = True
 
-        Dim TextBoxUrl8 As String = WebBrowser8.Document.ActiveElement.GetAttribute("href").ToString
-        If TextBoxUrl8 = "" Then
-            TextBoxUrl8 = WebBrowser8.StatusText
+        Dim strTarget As String = WebBrowser8.Document.ActiveElement.GetAttribute("href").ToString
+        If strTarget = "" Then
+            strTarget = WebBrowser8.StatusText
         End If
-        If TextBoxUrl8 = "" Then
+        If strTarget = "" Then
             Return
         End If
         Dim UrlBlank As String = "about:blank"
         Select Case UrlBlank
             Case WebBrowser1.Url.ToString
-                WebBrowser1.Navigate(TextBoxUrl8)
+                WebBrowser1.Navigate(strTarget)
             Case WebBrowser2.Url.ToString
-                WebBrowser2.Navigate(TextBoxUrl8)
+                WebBrowser2.Navigate(strTarget)
             Case WebBrowser3.Url.ToString
-                WebBrowser3.Navigate(TextBoxUrl8)
+                WebBrowser3.Navigate(strTarget)
             Case WebBrowser4.Url.ToString
-                WebBrowser4.Navigate(TextBoxUrl8)
+                WebBrowser4.Navigate(strTarget)
             Case WebBrowser5.Url.ToString
-                WebBrowser5.Navigate(TextBoxUrl8)
+                WebBrowser5.Navigate(strTarget)
             Case WebBrowser6.Url.ToString
-                WebBrowser6.Navigate(TextBoxUrl8)
+                WebBrowser6.Navigate(strTarget)
             Case WebBrowser7.Url.ToString
-                WebBrowser7.Navigate(TextBoxUrl8)
+                WebBrowser7.Navigate(strTarget)
             Case WebBrowser8.Url.ToString
-                WebBrowser8.Navigate(TextBoxUrl8)
+                WebBrowser8.Navigate(strTarget)
             Case WebBrowser9.Url.ToString
-                WebBrowser9.Navigate(TextBoxUrl8)
+                WebBrowser9.Navigate(strTarget)
             Case WebBrowser10.Url.ToString
-                WebBrowser10.Navigate(TextBoxUrl8)
+                WebBrowser10.Navigate(strTarget)
             Case Else
                 Dim fnew As New FormBraviNo()
                 fnew.Show()
-                fnew.WebBrowser1.Navigate(TextBoxUrl8)
+                fnew.WebBrowser1.Navigate(strTarget)
         End Select
     End Sub
 
@@ -323,39 +323,39 @@ Partial Public Class FormBraviNo
     Private Sub webbrowser9_NewWindow(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles WebBrowser9.NewWindow
         e.Cancel = True
 
-        Dim TextBoxUrl9 As String = WebBrowser9.Document.ActiveElement.GetAttribute("href").ToString
-        If TextBoxUrl9 = "" Then
-            TextBoxUrl9 = WebBrowser9.StatusText
+        Dim strTarget As String = WebBrowser9.Document.ActiveElement.GetAttribute("href").ToString
+        If strTarget = "" Then
+            strTarget = WebBrowser9.StatusText
         End If
-        If TextBoxUrl9 = "" Then
+        If strTarget = "" Then
             Return
         End If
         Dim UrlBlank As String = "about:blank"
         Select Case UrlBlank
             Case WebBrowser1.Url.ToString
-                WebBrowser1.Navigate(TextBoxUrl9)
+                WebBrowser1.Navigate(strTarget)
             Case WebBrowser2.Url.ToString
-                WebBrowser2.Navigate(TextBoxUrl9)
+                WebBrowser2.Navigate(strTarget)
             Case WebBrowser3.Url.ToString
-                WebBrowser3.Navigate(TextBoxUrl9)
+                WebBrowser3.Navigate(strTarget)
             Case WebBrowser4.Url.ToString
-                WebBrowser4.Navigate(TextBoxUrl9)
+                WebBrowser4.Navigate(strTarget)
             Case WebBrowser5.Url.ToString
-                WebBrowser5.Navigate(TextBoxUrl9)
+                WebBrowser5.Navigate(strTarget)
             Case WebBrowser6.Url.ToString
-                WebBrowser6.Navigate(TextBoxUrl9)
+                WebBrowser6.Navigate(strTarget)
             Case WebBrowser7.Url.ToString
-                WebBrowser7.Navigate(TextBoxUrl9)
+                WebBrowser7.Navigate(strTarget)
             Case WebBrowser8.Url.ToString
-                WebBrowser8.Navigate(TextBoxUrl9)
+                WebBrowser8.Navigate(strTarget)
             Case WebBrowser9.Url.ToString
-                WebBrowser9.Navigate(TextBoxUrl9)
+                WebBrowser9.Navigate(strTarget)
             Case WebBrowser10.Url.ToString
-                WebBrowser10.Navigate(TextBoxUrl9)
+                WebBrowser10.Navigate(strTarget)
             Case Else
                 Dim fnew As New FormBraviNo()
                 fnew.Show()
-                fnew.WebBrowser1.Navigate(TextBoxUrl9)
+                fnew.WebBrowser1.Navigate(strTarget)
         End Select
     End Sub
 
@@ -365,39 +365,39 @@ Partial Public Class FormBraviNo
     Private Sub webbrowser10_NewWindow(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles WebBrowser10.NewWindow
         e.Cancel = True
 
-        Dim TextBoxUrl10 As String = WebBrowser10.Document.ActiveElement.GetAttribute("href").ToString
-        If TextBoxUrl10 = "" Then
-            TextBoxUrl10 = WebBrowser10.StatusText
+        Dim strTarget As String = WebBrowser10.Document.ActiveElement.GetAttribute("href").ToString
+        If strTarget = "" Then
+            strTarget = WebBrowser10.StatusText
         End If
-        If TextBoxUrl10 = "" Then
+        If strTarget = "" Then
             Return
         End If
         Dim UrlBlank As String = "about:blank"
         Select Case UrlBlank
             Case WebBrowser1.Url.ToString
-                WebBrowser1.Navigate(TextBoxUrl10)
+                WebBrowser1.Navigate(strTarget)
             Case WebBrowser2.Url.ToString
-                WebBrowser2.Navigate(TextBoxUrl10)
+                WebBrowser2.Navigate(strTarget)
             Case WebBrowser3.Url.ToString
-                WebBrowser3.Navigate(TextBoxUrl10)
+                WebBrowser3.Navigate(strTarget)
             Case WebBrowser4.Url.ToString
-                WebBrowser4.Navigate(TextBoxUrl10)
+                WebBrowser4.Navigate(strTarget)
             Case WebBrowser5.Url.ToString
-                WebBrowser5.Navigate(TextBoxUrl10)
+                WebBrowser5.Navigate(strTarget)
             Case WebBrowser6.Url.ToString
-                WebBrowser6.Navigate(TextBoxUrl10)
+                WebBrowser6.Navigate(strTarget)
             Case WebBrowser7.Url.ToString
-                WebBrowser7.Navigate(TextBoxUrl10)
+                WebBrowser7.Navigate(strTarget)
             Case WebBrowser8.Url.ToString
-                WebBrowser8.Navigate(TextBoxUrl10)
+                WebBrowser8.Navigate(strTarget)
             Case WebBrowser9.Url.ToString
-                WebBrowser9.Navigate(TextBoxUrl10)
+                WebBrowser9.Navigate(strTarget)
             Case WebBrowser10.Url.ToString
-                WebBrowser10.Navigate(TextBoxUrl10)
+                WebBrowser10.Navigate(strTarget)
             Case Else
                 Dim fnew As New FormBraviNo()
                 fnew.Show()
-                fnew.WebBrowser1.Navigate(TextBoxUrl10)
+                fnew.WebBrowser1.Navigate(strTarget)
         End Select
     End Sub
 
