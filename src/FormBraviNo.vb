@@ -29,10 +29,10 @@ Partial Public Class FormBraviNo
         ' The layout is sized from the primary screen, not from the form. On a 1920 x 1080 screen
         ' the browser panel is 1752 x 980, and the title panel starts at x = 1752, y = 27.
         Dim WidthInt As Integer = Screen.PrimaryScreen.Bounds.Width
-        PanelBrowser.Width = Int(WidthInt) - 168
+        PanelBrowser.Width = WidthInt - 168
         PanelTitle.Location = New System.Drawing.Point(PanelBrowser.Width, 27)
         Dim HeightInt As Integer = Screen.PrimaryScreen.Bounds.Height
-        PanelBrowser.Height = Int(HeightInt) - 100
+        PanelBrowser.Height = HeightInt - 100
 
         ' The pages are stacked in one place, so the page brought to the front is the one the user
         ' sees.
