@@ -327,7 +327,7 @@ Partial Public Class FormBraviNo
         If strTarget = "" Then strTarget = Me.WebBrowser1.StatusText
         If strTarget = "" Then Exit Sub
         ' This is the value a free slot's URL must equal for the slot to take the pop-up.
-        Dim EmptyURL As String = "about:" + "blank"
+        Dim EmptyURL As String = "about:blank"
 
         ' Picks the first of the ten slots, in order 1 to 10, whose current URL equals EmptyURL,
         ' and loads the target there. If no slot matches, the target opens in WebBrowser1 of a new
